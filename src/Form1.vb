@@ -5,17 +5,17 @@ Imports System.Text
 Public Class Form1
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim strText As String = Nothing
-        Dim bldg As New StringBuilder
-        Dim iY As Integer
-        Dim barImage() As Byte = Encoding.ASCII.GetBytes(TextBox1.Text)
-        For iY = 0 To barImage.Length - 1
-            Dim x As Byte = barImage(iY)
+        Dim sbBinary As New StringBuilder
+        Dim iByte As Integer
+        Dim bytText() As Byte = Encoding.ASCII.GetBytes(TextBox1.Text)
+        For iByte = 0 To bytText.Length - 1
+            Dim x As Byte = bytText(iByte)
             ' ToString drops leading zeros, so padding keeps eight digits: 65 becomes 01000001.
-            bldg.Append(Convert.ToString(x, 2).PadLeft(8, "0"c))
-            bldg.Append(" ")
+            sbBinary.Append(Convert.ToString(x, 2).PadLeft(8, "0"c))
+            sbBinary.Append(" ")
         Next
 
-        strText = bldg.ToString.Substring(0, bldg.ToString.Length - 0)
+        strText = sbBinary.ToString.Substring(0, sbBinary.ToString.Length - 0)
         TextBox2.Text = strText
 
 
@@ -26,14 +26,14 @@ Public Class Form1
         TextBox1.Text = TextBox2.Text
         Dim dByte As Byte()
         Dim strText As String = Nothing
-        Dim strLoop As String
+        Dim strDigits As String
         ' Only 0 and 1 are kept, so separators are optional and other characters are ignored.
-        strLoop = Regex.Replace(TextBox1.Text, "[^01]", "")
+        strDigits = Regex.Replace(TextBox1.Text, "[^01]", "")
         ' Integer division drops leftover digits: 17 digits give 2 bytes, and fewer than 8 give an
         ' empty array.
-        ReDim dByte((strLoop.Length \ 8) - 1)
-        For iY As Integer = 0 To dByte.Length - 1
-            dByte(iY) = Convert.ToByte(strLoop.Substring((iY * 8), 8), 2)
+        ReDim dByte((strDigits.Length \ 8) - 1)
+        For iByte As Integer = 0 To dByte.Length - 1
+            dByte(iByte) = Convert.ToByte(strDigits.Substring((iByte * 8), 8), 2)
         Next
         strText = Encoding.ASCII.GetString(dByte)
         TextBox2.Text = strText
