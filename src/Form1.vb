@@ -4,19 +4,16 @@ Imports System.Text
 
 Public Class Form1
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        Dim strText As String = Nothing
         Dim sbBinary As New StringBuilder
         Dim iByte As Integer
         Dim bytText() As Byte = Encoding.ASCII.GetBytes(TextBox1.Text)
         For iByte = 0 To bytText.Length - 1
-            Dim x As Byte = bytText(iByte)
             ' ToString drops leading zeros, so padding keeps eight digits: 65 becomes 01000001.
-            sbBinary.Append(Convert.ToString(x, 2).PadLeft(8, "0"c))
+            sbBinary.Append(Convert.ToString(bytText(iByte), 2).PadLeft(8, "0"c))
             sbBinary.Append(" ")
         Next
 
-        strText = sbBinary.ToString.Substring(0, sbBinary.ToString.Length - 0)
-        TextBox2.Text = strText
+        TextBox2.Text = sbBinary.ToString
 
 
     End Sub
@@ -25,7 +22,6 @@ Public Class Form1
 
         TextBox1.Text = TextBox2.Text
         Dim dByte As Byte()
-        Dim strText As String = Nothing
         Dim strDigits As String
         ' Only 0 and 1 are kept, so separators are optional and other characters are ignored.
         strDigits = Regex.Replace(TextBox1.Text, "[^01]", "")
@@ -35,7 +31,6 @@ Public Class Form1
         For iByte As Integer = 0 To dByte.Length - 1
             dByte(iByte) = Convert.ToByte(strDigits.Substring((iByte * 8), 8), 2)
         Next
-        strText = Encoding.ASCII.GetString(dByte)
-        TextBox2.Text = strText
+        TextBox2.Text = Encoding.ASCII.GetString(dByte)
     End Sub
 End Class
